@@ -43,6 +43,7 @@ Partial Class Form1
         Me.RadioButton2 = New Global.System.Windows.Forms.RadioButton()
         Me.Label6 = New Global.System.Windows.Forms.Label()
         Me.Label8 = New Global.System.Windows.Forms.Label()
+        Me.Button1 = New Global.System.Windows.Forms.Button()
         Me.StatusStrip1 = New Global.System.Windows.Forms.StatusStrip()
         Me.ToolStripStatusLabel1 = New Global.System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripStatusLabel2 = New Global.System.Windows.Forms.ToolStripStatusLabel()
@@ -338,13 +339,21 @@ Partial Class Form1
         Me.Label8.Location = New Global.System.Drawing.Point(110, 47)
         Me.Label8.Name = "Label8"
         '
+        'Button1
+        '
+        Me.Button1.Location = New Global.System.Drawing.Point(12, 475)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New Global.System.Drawing.Size(150, 25)
+        Me.Button1.TabIndex = 22
+        Me.Button1.Text = "Тегло на планетите"
+        '
         'StatusStrip1
         '
         Me.StatusStrip1.Items.AddRange(New Global.System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.ToolStripStatusLabel2})
         Me.StatusStrip1.Location = New Global.System.Drawing.Point(0, 508)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New Global.System.Drawing.Size(572, 22)
-        Me.StatusStrip1.TabIndex = 22
+        Me.StatusStrip1.TabIndex = 23
         '
         'ToolStripStatusLabel1
         '
@@ -360,6 +369,7 @@ Partial Class Form1
         Me.AutoScaleMode = Global.System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New Global.System.Drawing.Size(572, 530)
         Me.Controls.Add(Me.StatusStrip1)
+        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.txtSmoon2)
@@ -443,6 +453,7 @@ Partial Class Form1
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
     Friend Label6 As System.Windows.Forms.Label
     Friend Label8 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
