@@ -6,8 +6,8 @@ Module Planets_teglo
     ''' </summary>
     Function PTeglo() As Integer
 
-        ' Only an empty box shows the warning.
-        If Form3.TextBox1.Text <> "" Then
+        ' An empty box, or text that is not a number, shows the warning.
+        If IsNumeric(Form3.TextBox1.Text) Then
             ' Conversion errors are suppressed, so later lines still run and the label below is
             ' always set.
             On Error Resume Next

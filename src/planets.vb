@@ -148,11 +148,10 @@ Module planets
         Ress_p = Temp1_d1 / Temp1_d2
         Form1.Res_d1.Text = Form1.planet_1.Text
         Form1.Res_d.Text = Ress_p & " X " & Form1.planet_2.Text
-        ' A quotient below 0.5 rounds to 0, meaning the first planet is the smaller one. The
-        ' division is then inverted and the names swapped, so the larger planet is named first.
-        ' With Mars first and Earth second, 0.107 rounds to 0 and becomes 9, with Earth named
-        ' first.
-        If Ress_p = 0 Or Ress_p < 0 Then
+        ' A quotient below 1 means the first planet is the smaller one. The division is then
+        ' inverted and the names swapped, so the larger planet is named first. With Mars first
+        ' and Earth second, 0.107 becomes 9, with Earth named first.
+        If Temp1_d1 / Temp1_d2 < 1 Then
             Ress_p = Temp1_d2 / Temp1_d1
             Form1.Res_d1.Text = Form1.planet_2.Text
             Form1.Res_d.Text = Ress_p & " X " & Form1.planet_1.Text
@@ -164,7 +163,7 @@ Module planets
         Ress_p = Temp2_d1 / Temp2_d2
         Form1.Label6.Text = Form1.planet_1.Text
         Form1.Label8.Text = Ress_p & " X " & Form1.planet_2.Text
-        If Ress_p = 0 Or Ress_p < 0 Then
+        If Temp2_d1 / Temp2_d2 < 1 Then
             Ress_p = Temp2_d2 / Temp2_d1
             Form1.Label6.Text = Form1.planet_2.Text
             Form1.Label8.Text = Ress_p & " X " & Form1.planet_1.Text
@@ -176,7 +175,7 @@ Module planets
         Ress_p = Temp3_d1 / Temp3_d2
         Form1.Label6.Text = Form1.planet_1.Text
         Form1.Label8.Text = Ress_p & " X " & Form1.planet_2.Text
-        If Ress_p = 0 Or Ress_p < 0 Then
+        If Temp3_d1 / Temp3_d2 < 1 Then
             Ress_p = Temp3_d2 / Temp3_d1
             Form1.Label6.Text = Form1.planet_2.Text
             Form1.Label8.Text = Ress_p & " X " & Form1.planet_1.Text
@@ -188,7 +187,7 @@ Module planets
         Ress_p = Temp4_d1 / Temp4_d2
         Form1.Res_d1.Text = Form1.planet_1.Text
         Form1.Res_d.Text = Ress_p & " X " & Form1.planet_2.Text
-        If Ress_p = 0 Or Ress_p < 0 Then
+        If Temp4_d1 / Temp4_d2 < 1 Then
             Ress_p = Temp4_d2 / Temp4_d1
             Form1.Res_d1.Text = Form1.planet_2.Text
             Form1.Res_d.Text = Ress_p & " X " & Form1.planet_1.Text

@@ -70,5 +70,10 @@ Public Class Form1Tests
         Form.RadioButton4.Checked = True
         Assert.Equal("Юпитер", Form.Label6.Text)
         Assert.Equal("11 X Земя", Form.Label8.Text)
+
+        ' 6790 / 12756 is about 0.53: the smaller planet is still named second.
+        Pick(3, 2)
+        Assert.Equal("Земя", Form.Label6.Text)
+        Assert.Equal("2 X Марс", Form.Label8.Text)
     End Sub
 End Class
