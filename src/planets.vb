@@ -4,12 +4,12 @@ Module planets
     ''' String and assigned Double literals, so each holds the number's text form, and every
     ''' calculation relies on implicit conversion back to Double.
     ''' </summary>
-    Public Planet1 As String = 3.3020999999999996E+23
+    Public Planet1 As String = 3.3021E+23
     Public Planet2 As String = 4.8685E+24
     Public Planet3 As String = 5.98E+24
     Public Planet4 As String = 6.4185E+23
     Public Planet5 As String = 1.899E+27
-    Public Planet6 As String = 5.6845999999999996E+26
+    Public Planet6 As String = 5.6846E+26
     Public Planet7 As String = 8.6832E+25
     Public Planet8 As String = 1.0243E+26
     Public Planet9 As String = 1.25E+22
@@ -58,7 +58,7 @@ Module planets
     Public RotationP5 As String = 34920
     Public RotationP6 As String = 38052
     Public RotationP7 As String = 62100
-    Public RotationP8 As String = 58139.99999999999
+    Public RotationP8 As String = 58140
     Public RotationP9 As String = 550800
     Public RotationP10 As String = 36000
     ''' <summary>
@@ -66,22 +66,22 @@ Module planets
     ''' unit labels set in the selection methods.
     ''' </summary>
     Public PlanVolume1 As String = 60830000000
-    Public PlanVolume2 As String = 9.279999999999999E+11
+    Public PlanVolume2 As String = 9.28E+11
     Public PlanVolume3 As String = 1083000000000
     Public PlanVolume4 As String = 163180000000
     Public PlanVolume5 As String = 1.4313E+15
     Public PlanVolume6 As String = 827130000000000
     Public PlanVolume7 As String = 68330000000000
-    Public PlanVolume8 As String = 6.253999999999999E+13
+    Public PlanVolume8 As String = 6.254E+13
     Public PlanVolume9 As String = 6.39E+09
     Public PlanVolume10 As String = 69551000000000
     Public Surface1 As String = 74800000
-    Public Surface2 As String = 4.5999999999999994E+08
+    Public Surface2 As String = 4.6E+08
     Public Surface3 As String = 510072000
     Public Surface4 As String = 144798500
     Public Surface5 As String = 61419000000
-    Public Surface6 As String = 4.269999999999999E+10
-    Public Surface7 As String = 8.115600000000001E+09
+    Public Surface6 As String = 4.27E+10
+    Public Surface7 As String = 8.1156E+09
     Public Surface8 As String = 7618300000
     Public Surface9 As String = 16650000
     Public Surface10 As String = 8178733701
