@@ -640,9 +640,9 @@ Module planets
         DecimalNumber1 = Form1.txtYear1.Text
         ' FormatNumber with 4 gives four decimal places, so 1.880887 becomes "1.8809", with
         ' separators taken from the current culture.
-        Form1.txtYear1.Text = Unitname4 & FormatNumber((DecimalNumber1), 4) & " земна/и год."
+        Form1.txtYear1.Text = Unitname4 & FormatNumber(DecimalNumber1, 4) & " земна/и год."
         DecimalNumber2 = Form1.txtYear2.Text
-        Form1.txtYear2.Text = Unitname4 & FormatNumber((DecimalNumber2), 4) & " земна/и год."
+        Form1.txtYear2.Text = Unitname4 & FormatNumber(DecimalNumber2, 4) & " земна/и год."
     End Function
 
     ''' <summary>
