@@ -219,7 +219,7 @@ Module planets
                 Form1.txtGravity1.Text = Plan1_g + Unitname3
                 ' Dividing the period by 365.2, which is Operiod3, gives the count in Earth years:
                 ' 686.9 / 365.2 ≈ 1.8809. FormatText reads this number back out of the box.
-                Form1.txtYear1.Text = Operiod1 / 365.2
+                Form1.txtYear1.Text = Operiod1 / Operiod3
                 ' RotationP is in seconds and is split into hours, minutes and seconds with
                 ' integer division. For example, 88560 gives 24, 36 and 0 and shows "24:36:0",
                 ' with no zero padding. Hrs, Min and Sec are Strings, so each result is converted
@@ -250,7 +250,7 @@ Module planets
                 Form1.txtMass1.Text = Planet2 + Unitname1
                 Form1.txtDiameter1.Text = Planet2_d + Unitname2
                 Form1.txtGravity1.Text = Plan2_g + Unitname3
-                Form1.txtYear1.Text = Operiod2 / 365.2
+                Form1.txtYear1.Text = Operiod2 / Operiod3
                 Hrs = RotationP2 \ 3600
                 Min = (RotationP2 - (Hrs * 3600)) \ 60
                 Sec = RotationP2 - ((Hrs * 3600) + (Min * 60))
@@ -269,7 +269,7 @@ Module planets
                 Form1.txtMass1.Text = Planet3 + Unitname1
                 Form1.txtDiameter1.Text = Planet3_d + Unitname2
                 Form1.txtGravity1.Text = Plan3_g + Unitname3
-                Form1.txtYear1.Text = Operiod3 / 365.2
+                Form1.txtYear1.Text = Operiod3 / Operiod3
                 Hrs = RotationP3 \ 3600
                 Min = (RotationP3 - (Hrs * 3600)) \ 60
                 Sec = RotationP3 - ((Hrs * 3600) + (Min * 60))
@@ -288,7 +288,7 @@ Module planets
                 Form1.txtMass1.Text = Planet4 + Unitname1
                 Form1.txtDiameter1.Text = Planet4_d + Unitname2
                 Form1.txtGravity1.Text = Plan4_g + Unitname3
-                Form1.txtYear1.Text = Operiod4 / 365.2
+                Form1.txtYear1.Text = Operiod4 / Operiod3
                 Hrs = RotationP4 \ 3600
                 Min = (RotationP4 - (Hrs * 3600)) \ 60
                 Sec = RotationP4 - ((Hrs * 3600) + (Min * 60))
@@ -307,7 +307,7 @@ Module planets
                 Form1.txtMass1.Text = Planet5 + Unitname1
                 Form1.txtDiameter1.Text = Planet5_d + Unitname2
                 Form1.txtGravity1.Text = Plan5_g + Unitname3
-                Form1.txtYear1.Text = Operiod5 / 365.2
+                Form1.txtYear1.Text = Operiod5 / Operiod3
                 Hrs = RotationP5 \ 3600
                 Min = (RotationP5 - (Hrs * 3600)) \ 60
                 Sec = RotationP5 - ((Hrs * 3600) + (Min * 60))
@@ -326,7 +326,7 @@ Module planets
                 Form1.txtMass1.Text = Planet6 + Unitname1
                 Form1.txtDiameter1.Text = Planet6_d + Unitname2
                 Form1.txtGravity1.Text = Plan6_g + Unitname3
-                Form1.txtYear1.Text = Operiod6 / 365.2
+                Form1.txtYear1.Text = Operiod6 / Operiod3
                 Hrs = RotationP6 \ 3600
                 Min = (RotationP6 - (Hrs * 3600)) \ 60
                 Sec = RotationP6 - ((Hrs * 3600) + (Min * 60))
@@ -345,7 +345,7 @@ Module planets
                 Form1.txtMass1.Text = Planet7 + Unitname1
                 Form1.txtDiameter1.Text = Planet7_d + Unitname2
                 Form1.txtGravity1.Text = Plan7_g + Unitname3
-                Form1.txtYear1.Text = Operiod7 / 365.2
+                Form1.txtYear1.Text = Operiod7 / Operiod3
                 Hrs = RotationP7 \ 3600
                 Min = (RotationP7 - (Hrs * 3600)) \ 60
                 Sec = RotationP7 - ((Hrs * 3600) + (Min * 60))
@@ -364,7 +364,7 @@ Module planets
                 Form1.txtMass1.Text = Planet8 + Unitname1
                 Form1.txtDiameter1.Text = Planet8_d + Unitname2
                 Form1.txtGravity1.Text = Plan8_g + Unitname3
-                Form1.txtYear1.Text = Operiod8 / 365.2
+                Form1.txtYear1.Text = Operiod8 / Operiod3
                 Hrs = RotationP8 \ 3600
                 Min = (RotationP8 - (Hrs * 3600)) \ 60
                 Sec = RotationP8 - ((Hrs * 3600) + (Min * 60))
@@ -383,7 +383,7 @@ Module planets
                 Form1.txtMass1.Text = Planet9 + Unitname1
                 Form1.txtDiameter1.Text = Planet9_d + Unitname2
                 Form1.txtGravity1.Text = Plan9_g + Unitname3
-                Form1.txtYear1.Text = Operiod9 / 365.2
+                Form1.txtYear1.Text = Operiod9 / Operiod3
                 Hrs = RotationP9 \ 3600
                 Min = (RotationP9 - (Hrs * 3600)) \ 60
                 Sec = RotationP9 - ((Hrs * 3600) + (Min * 60))
@@ -402,7 +402,7 @@ Module planets
                 Form1.txtMass1.Text = Planet10 + Unitname1
                 Form1.txtDiameter1.Text = Planet10_d + Unitname2
                 Form1.txtGravity1.Text = Plan10_g + Unitname3
-                Form1.txtYear1.Text = Operiod10 / 365.2
+                Form1.txtYear1.Text = Operiod10 / Operiod3
                 Hrs = RotationP10 \ 3600
                 Min = (RotationP10 - (Hrs * 3600)) \ 60
                 Sec = RotationP10 - ((Hrs * 3600) + (Min * 60))
@@ -440,7 +440,7 @@ Module planets
                 Form1.txtMass2.Text = Planet1 + Unitname1
                 Form1.txtDiameter2.Text = Planet1_d + Unitname2
                 Form1.txtGravity2.Text = Plan1_g + Unitname3
-                Form1.txtYear2.Text = Operiod1 / 365.2
+                Form1.txtYear2.Text = Operiod1 / Operiod3
                 Hrs = RotationP1 \ 3600
                 Min = (RotationP1 - (Hrs * 3600)) \ 60
                 Sec = RotationP1 - ((Hrs * 3600) + (Min * 60))
@@ -459,7 +459,7 @@ Module planets
                 Form1.txtMass2.Text = Planet2 + Unitname1
                 Form1.txtDiameter2.Text = Planet2_d + Unitname2
                 Form1.txtGravity2.Text = Plan2_g + Unitname3
-                Form1.txtYear2.Text = Operiod2 / 365.2
+                Form1.txtYear2.Text = Operiod2 / Operiod3
                 Hrs = RotationP2 \ 3600
                 Min = (RotationP2 - (Hrs * 3600)) \ 60
                 Sec = RotationP2 - ((Hrs * 3600) + (Min * 60))
@@ -478,7 +478,7 @@ Module planets
                 Form1.txtMass2.Text = Planet3 + Unitname1
                 Form1.txtDiameter2.Text = Planet3_d + Unitname2
                 Form1.txtGravity2.Text = Plan3_g + Unitname3
-                Form1.txtYear2.Text = Operiod3 / 365.2
+                Form1.txtYear2.Text = Operiod3 / Operiod3
                 Hrs = RotationP3 \ 3600
                 Min = (RotationP3 - (Hrs * 3600)) \ 60
                 Sec = RotationP3 - ((Hrs * 3600) + (Min * 60))
@@ -497,7 +497,7 @@ Module planets
                 Form1.txtMass2.Text = Planet4 + Unitname1
                 Form1.txtDiameter2.Text = Planet4_d + Unitname2
                 Form1.txtGravity2.Text = Plan4_g + Unitname3
-                Form1.txtYear2.Text = Operiod4 / 365.2
+                Form1.txtYear2.Text = Operiod4 / Operiod3
                 Hrs = RotationP4 \ 3600
                 Min = (RotationP4 - (Hrs * 3600)) \ 60
                 Sec = RotationP4 - ((Hrs * 3600) + (Min * 60))
@@ -516,7 +516,7 @@ Module planets
                 Form1.txtMass2.Text = Planet5 + Unitname1
                 Form1.txtDiameter2.Text = Planet5_d + Unitname2
                 Form1.txtGravity2.Text = Plan5_g + Unitname3
-                Form1.txtYear2.Text = Operiod5 / 365.2
+                Form1.txtYear2.Text = Operiod5 / Operiod3
                 Hrs = RotationP5 \ 3600
                 Min = (RotationP5 - (Hrs * 3600)) \ 60
                 Sec = RotationP5 - ((Hrs * 3600) + (Min * 60))
@@ -535,7 +535,7 @@ Module planets
                 Form1.txtMass2.Text = Planet6 + Unitname1
                 Form1.txtDiameter2.Text = Planet6_d + Unitname2
                 Form1.txtGravity2.Text = Plan6_g + Unitname3
-                Form1.txtYear2.Text = Operiod6 / 365.2
+                Form1.txtYear2.Text = Operiod6 / Operiod3
                 Hrs = RotationP6 \ 3600
                 Min = (RotationP6 - (Hrs * 3600)) \ 60
                 Sec = RotationP6 - ((Hrs * 3600) + (Min * 60))
@@ -554,7 +554,7 @@ Module planets
                 Form1.txtMass2.Text = Planet7 + Unitname1
                 Form1.txtDiameter2.Text = Planet7_d + Unitname2
                 Form1.txtGravity2.Text = Plan7_g + Unitname3
-                Form1.txtYear2.Text = Operiod7 / 365.2
+                Form1.txtYear2.Text = Operiod7 / Operiod3
                 Hrs = RotationP7 \ 3600
                 Min = (RotationP7 - (Hrs * 3600)) \ 60
                 Sec = RotationP7 - ((Hrs * 3600) + (Min * 60))
@@ -573,7 +573,7 @@ Module planets
                 Form1.txtMass2.Text = Planet8 + Unitname1
                 Form1.txtDiameter2.Text = Planet8_d + Unitname2
                 Form1.txtGravity2.Text = Plan8_g + Unitname3
-                Form1.txtYear2.Text = Operiod8 / 365.2
+                Form1.txtYear2.Text = Operiod8 / Operiod3
                 Hrs = RotationP8 \ 3600
                 Min = (RotationP8 - (Hrs * 3600)) \ 60
                 Sec = RotationP8 - ((Hrs * 3600) + (Min * 60))
@@ -592,7 +592,7 @@ Module planets
                 Form1.txtMass2.Text = Planet9 + Unitname1
                 Form1.txtDiameter2.Text = Planet9_d + Unitname2
                 Form1.txtGravity2.Text = Plan9_g + Unitname3
-                Form1.txtYear2.Text = Operiod9 / 365.2
+                Form1.txtYear2.Text = Operiod9 / Operiod3
                 Hrs = RotationP9 \ 3600
                 Min = (RotationP9 - (Hrs * 3600)) \ 60
                 Sec = RotationP9 - ((Hrs * 3600) + (Min * 60))
@@ -611,7 +611,7 @@ Module planets
                 Form1.txtMass2.Text = Planet10 + Unitname1
                 Form1.txtDiameter2.Text = Planet10_d + Unitname2
                 Form1.txtGravity2.Text = Plan10_g + Unitname3
-                Form1.txtYear2.Text = Operiod10 / 365.2
+                Form1.txtYear2.Text = Operiod10 / Operiod3
                 Hrs = RotationP10 \ 3600
                 Min = (RotationP10 - (Hrs * 3600)) \ 60
                 Sec = RotationP10 - ((Hrs * 3600) + (Min * 60))
