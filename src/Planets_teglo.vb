@@ -19,47 +19,47 @@ Module Planets_teglo
                     TegloH = Form3.TextBox1.Text
                     ' The text becomes a number and the product a string, e.g. 50 * 0.38 gives
                     ' "19".
-                    ResTeglo = TegloH * 0.38
+                    ResTeglo = TegloH * Plan1_g
                     Form3.TextBox2.Text = ResTeglo & " кг"
 
                 Case 1
                     TegloH = Form3.TextBox1.Text
-                    ResTeglo = TegloH * 0.91
+                    ResTeglo = TegloH * Plan2_g
                     Form3.TextBox2.Text = ResTeglo & " кг"
 
                 Case 2
                     TegloH = Form3.TextBox1.Text
-                    ResTeglo = TegloH * 1.0
+                    ResTeglo = TegloH * Plan3_g
                     Form3.TextBox2.Text = ResTeglo & " кг"
 
                 Case 3
                     TegloH = Form3.TextBox1.Text
-                    ResTeglo = TegloH * 0.38
+                    ResTeglo = TegloH * Plan4_g
                     Form3.TextBox2.Text = ResTeglo & " кг"
 
                 Case 4
                     TegloH = Form3.TextBox1.Text
-                    ResTeglo = TegloH * 2.54
+                    ResTeglo = TegloH * Plan5_g
                     Form3.TextBox2.Text = ResTeglo & " кг"
 
                 Case 5
                     TegloH = Form3.TextBox1.Text
-                    ResTeglo = TegloH * 1.08
+                    ResTeglo = TegloH * Plan6_g
                     Form3.TextBox2.Text = ResTeglo & " кг"
 
                 Case 6
                     TegloH = Form3.TextBox1.Text
-                    ResTeglo = TegloH * 0.91
+                    ResTeglo = TegloH * Plan7_g
                     Form3.TextBox2.Text = ResTeglo & " кг"
 
                 Case 7
                     TegloH = Form3.TextBox1.Text
-                    ResTeglo = TegloH * 1.19
+                    ResTeglo = TegloH * Plan8_g
                     Form3.TextBox2.Text = ResTeglo & " кг"
 
                 Case 8
                     TegloH = Form3.TextBox1.Text
-                    ResTeglo = TegloH * 0.08
+                    ResTeglo = TegloH * Plan9_g
                     Form3.TextBox2.Text = ResTeglo & " кг"
 
                 Case 9
@@ -69,7 +69,7 @@ Module Planets_teglo
 
                 Case 10
                     TegloH = Form3.TextBox1.Text
-                    ResTeglo = TegloH * 1.0
+                    ResTeglo = TegloH * Plan10_g
                     Form3.TextBox2.Text = ResTeglo & " кг"
 
             End Select
