@@ -18,9 +18,9 @@ Partial Class Form1
         Me.lblYear = New Global.System.Windows.Forms.Label()
         Me.txtYear1 = New Global.System.Windows.Forms.TextBox()
         Me.txtYear2 = New Global.System.Windows.Forms.TextBox()
-        Me.lblOrbitP = New Global.System.Windows.Forms.Label()
-        Me.txtOrbitP1 = New Global.System.Windows.Forms.TextBox()
-        Me.txtOrbitP2 = New Global.System.Windows.Forms.TextBox()
+        Me.lblRotationP = New Global.System.Windows.Forms.Label()
+        Me.txtRotationP1 = New Global.System.Windows.Forms.TextBox()
+        Me.txtRotationP2 = New Global.System.Windows.Forms.TextBox()
         Me.lblArea = New Global.System.Windows.Forms.Label()
         Me.txtArea1 = New Global.System.Windows.Forms.TextBox()
         Me.txtArea2 = New Global.System.Windows.Forms.TextBox()
@@ -152,26 +152,26 @@ Partial Class Form1
         Me.txtYear2.Size = New Global.System.Drawing.Size(200, 20)
         Me.txtYear2.TabIndex = 9
         '
-        'lblOrbitP
+        'lblRotationP
         '
-        Me.lblOrbitP.AutoSize = True
-        Me.lblOrbitP.Location = New Global.System.Drawing.Point(12, 262)
-        Me.lblOrbitP.Name = "lblOrbitP"
-        Me.lblOrbitP.Text = "Денонощие"
+        Me.lblRotationP.AutoSize = True
+        Me.lblRotationP.Location = New Global.System.Drawing.Point(12, 262)
+        Me.lblRotationP.Name = "lblRotationP"
+        Me.lblRotationP.Text = "Денонощие"
         '
-        'txtOrbitP1
+        'txtRotationP1
         '
-        Me.txtOrbitP1.Location = New Global.System.Drawing.Point(150, 259)
-        Me.txtOrbitP1.Name = "txtOrbitP1"
-        Me.txtOrbitP1.Size = New Global.System.Drawing.Size(200, 20)
-        Me.txtOrbitP1.TabIndex = 10
+        Me.txtRotationP1.Location = New Global.System.Drawing.Point(150, 259)
+        Me.txtRotationP1.Name = "txtRotationP1"
+        Me.txtRotationP1.Size = New Global.System.Drawing.Size(200, 20)
+        Me.txtRotationP1.TabIndex = 10
         '
-        'txtOrbitP2
+        'txtRotationP2
         '
-        Me.txtOrbitP2.Location = New Global.System.Drawing.Point(360, 259)
-        Me.txtOrbitP2.Name = "txtOrbitP2"
-        Me.txtOrbitP2.Size = New Global.System.Drawing.Size(200, 20)
-        Me.txtOrbitP2.TabIndex = 11
+        Me.txtRotationP2.Location = New Global.System.Drawing.Point(360, 259)
+        Me.txtRotationP2.Name = "txtRotationP2"
+        Me.txtRotationP2.Size = New Global.System.Drawing.Size(200, 20)
+        Me.txtRotationP2.TabIndex = 11
         '
         'lblArea
         '
@@ -384,9 +384,9 @@ Partial Class Form1
         Me.Controls.Add(Me.txtArea2)
         Me.Controls.Add(Me.txtArea1)
         Me.Controls.Add(Me.lblArea)
-        Me.Controls.Add(Me.txtOrbitP2)
-        Me.Controls.Add(Me.txtOrbitP1)
-        Me.Controls.Add(Me.lblOrbitP)
+        Me.Controls.Add(Me.txtRotationP2)
+        Me.Controls.Add(Me.txtRotationP1)
+        Me.Controls.Add(Me.lblRotationP)
         Me.Controls.Add(Me.txtYear2)
         Me.Controls.Add(Me.txtYear1)
         Me.Controls.Add(Me.lblYear)
@@ -428,9 +428,9 @@ Partial Class Form1
     Friend lblYear As System.Windows.Forms.Label
     Friend txtYear1 As System.Windows.Forms.TextBox
     Friend txtYear2 As System.Windows.Forms.TextBox
-    Friend lblOrbitP As System.Windows.Forms.Label
-    Friend txtOrbitP1 As System.Windows.Forms.TextBox
-    Friend txtOrbitP2 As System.Windows.Forms.TextBox
+    Friend lblRotationP As System.Windows.Forms.Label
+    Friend txtRotationP1 As System.Windows.Forms.TextBox
+    Friend txtRotationP2 As System.Windows.Forms.TextBox
     Friend lblArea As System.Windows.Forms.Label
     Friend txtArea1 As System.Windows.Forms.TextBox
     Friend txtArea2 As System.Windows.Forms.TextBox

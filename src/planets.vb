@@ -229,7 +229,7 @@ Module planets
                 Sec = RotationP1 - ((Hrs * 3600) + (Min * 60))
                 ' Unitname4 still holds the h:m:s label at this point. It is overwritten a few
                 ' lines below, so this line must stay ahead of that assignment.
-                Form1.txtOrbitP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea1.Text = Surface1 + Unitname5
                 Form1.txtVolume1.Text = PlanVolume1 + Unitname6
                 Form1.txtSpeedR1.Text = EquatorSpeed1 + Unitname7
@@ -254,7 +254,7 @@ Module planets
                 Hrs = RotationP2 \ 3600
                 Min = (RotationP2 - (Hrs * 3600)) \ 60
                 Sec = RotationP2 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea1.Text = Surface2 + Unitname5
                 Form1.txtVolume1.Text = PlanVolume2 + Unitname6
                 Form1.txtSpeedR1.Text = EquatorSpeed2 + Unitname7
@@ -273,7 +273,7 @@ Module planets
                 Hrs = RotationP3 \ 3600
                 Min = (RotationP3 - (Hrs * 3600)) \ 60
                 Sec = RotationP3 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea1.Text = Surface3 + Unitname5
                 Form1.txtVolume1.Text = PlanVolume3 + Unitname6
                 Form1.txtSpeedR1.Text = EquatorSpeed3 + Unitname7
@@ -292,7 +292,7 @@ Module planets
                 Hrs = RotationP4 \ 3600
                 Min = (RotationP4 - (Hrs * 3600)) \ 60
                 Sec = RotationP4 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea1.Text = Surface4 + Unitname5
                 Form1.txtVolume1.Text = PlanVolume4 + Unitname6
                 Form1.txtSpeedR1.Text = EquatorSpeed4 + Unitname7
@@ -311,7 +311,7 @@ Module planets
                 Hrs = RotationP5 \ 3600
                 Min = (RotationP5 - (Hrs * 3600)) \ 60
                 Sec = RotationP5 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea1.Text = Surface5 + Unitname5
                 Form1.txtVolume1.Text = PlanVolume5 + Unitname6
                 Form1.txtSpeedR1.Text = EquatorSpeed5 + Unitname7
@@ -330,7 +330,7 @@ Module planets
                 Hrs = RotationP6 \ 3600
                 Min = (RotationP6 - (Hrs * 3600)) \ 60
                 Sec = RotationP6 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea1.Text = Surface6 + Unitname5
                 Form1.txtVolume1.Text = PlanVolume6 + Unitname6
                 Form1.txtSpeedR1.Text = EquatorSpeed6 + Unitname7
@@ -349,7 +349,7 @@ Module planets
                 Hrs = RotationP7 \ 3600
                 Min = (RotationP7 - (Hrs * 3600)) \ 60
                 Sec = RotationP7 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea1.Text = Surface7 + Unitname5
                 Form1.txtVolume1.Text = PlanVolume7 + Unitname6
                 Form1.txtSpeedR1.Text = EquatorSpeed7 + Unitname7
@@ -368,7 +368,7 @@ Module planets
                 Hrs = RotationP8 \ 3600
                 Min = (RotationP8 - (Hrs * 3600)) \ 60
                 Sec = RotationP8 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea1.Text = Surface8 + Unitname5
                 Form1.txtVolume1.Text = PlanVolume8 + Unitname6
                 Form1.txtSpeedR1.Text = EquatorSpeed8 + Unitname7
@@ -387,7 +387,7 @@ Module planets
                 Hrs = RotationP9 \ 3600
                 Min = (RotationP9 - (Hrs * 3600)) \ 60
                 Sec = RotationP9 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea1.Text = Surface9 + Unitname5
                 Form1.txtVolume1.Text = PlanVolume9 + Unitname6
                 Form1.txtSpeedR1.Text = EquatorSpeed9 + Unitname7
@@ -406,7 +406,7 @@ Module planets
                 Hrs = RotationP10 \ 3600
                 Min = (RotationP10 - (Hrs * 3600)) \ 60
                 Sec = RotationP10 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP1.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea1.Text = Surface10 + Unitname5
                 Form1.txtVolume1.Text = PlanVolume10 + Unitname6
                 Form1.txtSpeedR1.Text = EquatorSpeed10 + Unitname7
@@ -444,7 +444,7 @@ Module planets
                 Hrs = RotationP1 \ 3600
                 Min = (RotationP1 - (Hrs * 3600)) \ 60
                 Sec = RotationP1 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea2.Text = Surface1 + Unitname5
                 Form1.txtVolume2.Text = PlanVolume1 + Unitname6
                 Form1.txtSpeedR2.Text = EquatorSpeed1 + Unitname7
@@ -463,7 +463,7 @@ Module planets
                 Hrs = RotationP2 \ 3600
                 Min = (RotationP2 - (Hrs * 3600)) \ 60
                 Sec = RotationP2 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea2.Text = Surface2 + Unitname5
                 Form1.txtVolume2.Text = PlanVolume2 + Unitname6
                 Form1.txtSpeedR2.Text = EquatorSpeed2 + Unitname7
@@ -482,7 +482,7 @@ Module planets
                 Hrs = RotationP3 \ 3600
                 Min = (RotationP3 - (Hrs * 3600)) \ 60
                 Sec = RotationP3 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea2.Text = Surface3 + Unitname5
                 Form1.txtVolume2.Text = PlanVolume3 + Unitname6
                 Form1.txtSpeedR2.Text = EquatorSpeed3 + Unitname7
@@ -501,7 +501,7 @@ Module planets
                 Hrs = RotationP4 \ 3600
                 Min = (RotationP4 - (Hrs * 3600)) \ 60
                 Sec = RotationP4 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea2.Text = Surface4 + Unitname5
                 Form1.txtVolume2.Text = PlanVolume4 + Unitname6
                 Form1.txtSpeedR2.Text = EquatorSpeed4 + Unitname7
@@ -520,7 +520,7 @@ Module planets
                 Hrs = RotationP5 \ 3600
                 Min = (RotationP5 - (Hrs * 3600)) \ 60
                 Sec = RotationP5 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea2.Text = Surface5 + Unitname5
                 Form1.txtVolume2.Text = PlanVolume5 + Unitname6
                 Form1.txtSpeedR2.Text = EquatorSpeed5 + Unitname7
@@ -539,7 +539,7 @@ Module planets
                 Hrs = RotationP6 \ 3600
                 Min = (RotationP6 - (Hrs * 3600)) \ 60
                 Sec = RotationP6 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea2.Text = Surface6 + Unitname5
                 Form1.txtVolume2.Text = PlanVolume6 + Unitname6
                 Form1.txtSpeedR2.Text = EquatorSpeed6 + Unitname7
@@ -558,7 +558,7 @@ Module planets
                 Hrs = RotationP7 \ 3600
                 Min = (RotationP7 - (Hrs * 3600)) \ 60
                 Sec = RotationP7 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea2.Text = Surface7 + Unitname5
                 Form1.txtVolume2.Text = PlanVolume7 + Unitname6
                 Form1.txtSpeedR2.Text = EquatorSpeed7 + Unitname7
@@ -577,7 +577,7 @@ Module planets
                 Hrs = RotationP8 \ 3600
                 Min = (RotationP8 - (Hrs * 3600)) \ 60
                 Sec = RotationP8 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea2.Text = Surface8 + Unitname5
                 Form1.txtVolume2.Text = PlanVolume8 + Unitname6
                 Form1.txtSpeedR2.Text = EquatorSpeed8 + Unitname7
@@ -596,7 +596,7 @@ Module planets
                 Hrs = RotationP9 \ 3600
                 Min = (RotationP9 - (Hrs * 3600)) \ 60
                 Sec = RotationP9 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea2.Text = Surface9 + Unitname5
                 Form1.txtVolume2.Text = PlanVolume9 + Unitname6
                 Form1.txtSpeedR2.Text = EquatorSpeed9 + Unitname7
@@ -615,7 +615,7 @@ Module planets
                 Hrs = RotationP10 \ 3600
                 Min = (RotationP10 - (Hrs * 3600)) \ 60
                 Sec = RotationP10 - ((Hrs * 3600) + (Min * 60))
-                Form1.txtOrbitP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
+                Form1.txtRotationP2.Text = Hrs & ":" & Min & ":" & Sec & Unitname4
                 Form1.txtArea2.Text = Surface10 + Unitname5
                 Form1.txtVolume2.Text = PlanVolume10 + Unitname6
                 Form1.txtSpeedR2.Text = EquatorSpeed10 + Unitname7

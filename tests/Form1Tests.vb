@@ -23,7 +23,7 @@ Public Class Form1Tests
         Assert.Equal("6790 km", Form.txtDiameter1.Text)
         Assert.Equal("0.38 g", Form.txtGravity1.Text)
         Assert.Equal("686.9 = 1.8809 земна/и год.", Form.txtYear1.Text)
-        Assert.Equal("24:36:0 час:мин:сек", Form.txtOrbitP1.Text)
+        Assert.Equal("24:36:0 час:мин:сек", Form.txtRotationP1.Text)
         Assert.Equal("144798500 кв. км", Form.txtArea1.Text)
         Assert.Equal("163180000000 куб. км", Form.txtVolume1.Text)
         Assert.Equal("868.22 км/ч", Form.txtSpeedR1.Text)
@@ -35,7 +35,7 @@ Public Class Form1Tests
         Form.planet_2.SelectedIndex = 4
         Assert.Equal("1.899E+27 kg", Form.txtMass2.Text)
         Assert.Equal("4335.3 = 11.8710 земна/и год.", Form.txtYear2.Text)
-        Assert.Equal("9:42:0 час:мин:сек", Form.txtOrbitP2.Text)
+        Assert.Equal("9:42:0 час:мин:сек", Form.txtRotationP2.Text)
         Assert.Equal("686.9 = 1.8809 земна/и год.", Form.txtYear1.Text)
     End Sub
 
